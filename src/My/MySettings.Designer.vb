@@ -314,4 +314,14 @@ Namespace My
             End Set
         End Property
     End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        Friend ReadOnly Property Settings() As Global.PPCMixer.My.MySettings
+            Get
+                Return Global.PPCMixer.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
