@@ -166,15 +166,15 @@ Public Class Main
         Return formatedUrl
     End Function
 
-    Private Sub txtKeywords_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtKeywords_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtKeywords.TextChanged
         My.Settings.Keywords = Me.txtKeywords.Text
     End Sub
 
-    Private Sub txtListingNames_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtListingNames_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtListingNames.TextChanged
         My.Settings.ListingNames = Me.txtListingNames.Text
     End Sub
 
-    Private Sub txtURLs_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtURLs_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtURLs.TextChanged
         My.Settings.Urls = Me.txtURLs.Text
     End Sub
 

@@ -116,12 +116,17 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub WindowLayoutIsBackInANewMain()
+    Public Sub TypedTextAndWindowLayoutAreBackInANewMain()
         Dim main As Form = OpenMain()
+        Find(Of TextBox)(main, "txtKeywords").Text = "ab.com"
+        Click(main, "btnKeywordsGo")
         main.Width = 700
         Find(Of SplitContainer)(main, "splitKeyword").SplitterDistance = 150
         main.Close()
         main = OpenMain()
+        Assert.Equal("ab.com", Find(Of TextBox)(main, "txtKeywords").Text)
+        Assert.Equal("ab.com", Find(Of TextBox)(main, "txtListingNames").Text)
+        Assert.Equal("http://www.mysite.example/ab-com/ab-com.html", Find(Of TextBox)(main, "txtURLs").Text)
         Assert.Equal(700, main.Width)
         Assert.Equal(150, Find(Of SplitContainer)(main, "splitKeyword").SplitterDistance)
     End Sub
