@@ -4,9 +4,9 @@ Public Class Main
     Private m_orig_keyword As String
     ''' <summary>
     ''' String.Split needs a string array for a multi-character separator. Lines are split on CrLf
-    ''' only.
+    ''' or on a bare Lf, which Mono's TextBox writes for Enter and user.config gives back.
     ''' </summary>
-    Private m_crlf() As String = {vbCrLf}
+    Private m_crlf() As String = {vbCrLf, vbLf}
     Private m_IsStartup As Boolean
 
     Private Sub btnKeywordsGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKeywordsGo.Click

@@ -50,17 +50,17 @@ Public Class MainTests
     Public Sub ProcessKeywordsGivesOneUrlAKeywordLine()
         Dim main As Form = OpenMain()
         Find(Of TextBox)(main, "txtUrlFormat").Text = "u/{keyword}/{expanded}"
-        Find(Of TextBox)(main, "txtKeywords").Text = "my site.com" & vbCrLf & vbCrLf & "seewhy"
+        Find(Of TextBox)(main, "txtKeywords").Text = "my site.com" & vbLf & vbCrLf & "seewhy"
         Click(main, "btnKeywordsGo")
         Assert.Equal("u/my-site-com/my-site-com" & vbCrLf & "u//" & vbCrLf & "u/seewhy/seewhy", Find(Of TextBox)(main, "txtURLs").Text)
-        Assert.Equal("my site.com" & vbCrLf & vbCrLf & "seewhy", Find(Of TextBox)(main, "txtListingNames").Text)
+        Assert.Equal("my site.com" & vbLf & vbCrLf & "seewhy", Find(Of TextBox)(main, "txtListingNames").Text)
     End Sub
 
     <Fact>
     Public Sub DomainMixGivesEachFormatOfEachNonEmptyLine()
         Dim main As Form = OpenMain()
         Find(Of TextBox)(main, "txtUrlFormat").Text = "{keyword}|{expanded}"
-        Find(Of TextBox)(main, "txtKeywords").Text = "ab.com" & vbCrLf & vbCrLf & "cd.net"
+        Find(Of TextBox)(main, "txtKeywords").Text = "ab.com" & vbCrLf & vbLf & "cd.net"
         Click(main, "btnDomainMix")
         Assert.Equal(String.Join(vbCrLf, "ab.com", "www.ab.com", "http://www.ab.com", "www.ab", "www ab com", "wwwabcom", "ab", "http www ab com",
                                  "cd.net", "www.cd.net", "http://www.cd.net", "www.cd", "www cd net", "wwwcdnet", "cd", "http www cd net"),
