@@ -127,6 +127,11 @@ Public Class Main
 
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         m_IsStartup = True
+        ' Mono's TextBox makes a ContextMenu of its own, which is shown before a ContextMenuStrip;
+        ' dropping it lets the designer's Select and Copy All menus show.
+        Me.txtKeywords.ContextMenu = Nothing
+        Me.txtListingNames.ContextMenu = Nothing
+        Me.txtURLs.ContextMenu = Nothing
 
         restoreSettings()
         Me.txtUrlFormat.Text = My.Settings.UrlFormat

@@ -116,6 +116,16 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub BoxesWithAMenuStripCarryNoOtherMenuAfterLoad()
+        ' Mono's ContextMenu getter hides a TextBox's own menu, so the field it shows from is read.
+        Dim shown As Reflection.FieldInfo = GetType(Control).GetField("context_menu", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim main As Form = OpenMain()
+        For Each name As String In {"txtKeywords", "txtListingNames", "txtURLs"}
+            Assert.Null(shown.GetValue(Find(Of TextBox)(main, name)))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub TypedTextAndWindowLayoutAreBackInANewMain()
         Dim main As Form = OpenMain()
         Find(Of TextBox)(main, "txtKeywords").Text = "ab.com"
