@@ -211,10 +211,10 @@ Partial Class Main
         'panelKeywords
         '
         Me.panelKeywords.Controls.Add(Me.lblTitleKeywords)
-        Me.panelKeywords.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.panelKeywords.Dock = System.Windows.Forms.DockStyle.Top
         Me.panelKeywords.Location = New System.Drawing.Point(0, 0)
         Me.panelKeywords.Name = "panelKeywords"
-        Me.panelKeywords.Size = New System.Drawing.Size(201, 269)
+        Me.panelKeywords.Size = New System.Drawing.Size(201, 25)
         Me.panelKeywords.TabIndex = 0
         '
         'lblTitleKeywords
@@ -273,10 +273,10 @@ Partial Class Main
         'panelUrls
         '
         Me.panelUrls.Controls.Add(Me.lblTitleListingName)
-        Me.panelUrls.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.panelUrls.Dock = System.Windows.Forms.DockStyle.Top
         Me.panelUrls.Location = New System.Drawing.Point(0, 0)
         Me.panelUrls.Name = "panelUrls"
-        Me.panelUrls.Size = New System.Drawing.Size(194, 269)
+        Me.panelUrls.Size = New System.Drawing.Size(194, 25)
         Me.panelUrls.TabIndex = 1
         '
         'lblTitleListingName
@@ -302,10 +302,10 @@ Partial Class Main
         'Panel2
         '
         Me.Panel2.Controls.Add(Me.lblTitleUrl)
-        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel2.Location = New System.Drawing.Point(0, 0)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(208, 269)
+        Me.Panel2.Size = New System.Drawing.Size(208, 25)
         Me.Panel2.TabIndex = 1
         '
         'lblTitleUrl
