@@ -30,7 +30,7 @@ Partial Class Main
         Me.txtUrlFormat = New System.Windows.Forms.TextBox
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.HealthBenefitsOpportunitiesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.BusinessOpportunitiesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.GreatHostingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HealthBenefitsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SendFeedbackToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -136,16 +136,16 @@ Partial Class Main
         '
         'AboutToolStripMenuItem
         '
-        Me.AboutToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TheVeldaRio, Me.HealthBenefitsOpportunitiesToolStripMenuItem, Me.GreatHostingToolStripMenuItem, Me.HealthBenefitsToolStripMenuItem, Me.SendFeedbackToolStripMenuItem})
+        Me.AboutToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TheVeldaRio, Me.BusinessOpportunitiesToolStripMenuItem, Me.GreatHostingToolStripMenuItem, Me.HealthBenefitsToolStripMenuItem, Me.SendFeedbackToolStripMenuItem})
         Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
         Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(48, 20)
         Me.AboutToolStripMenuItem.Text = "About"
         '
-        'HealthBenefitsOpportunitiesToolStripMenuItem
+        'BusinessOpportunitiesToolStripMenuItem
         '
-        Me.HealthBenefitsOpportunitiesToolStripMenuItem.Name = "HealthBenefitsOpportunitiesToolStripMenuItem"
-        Me.HealthBenefitsOpportunitiesToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
-        Me.HealthBenefitsOpportunitiesToolStripMenuItem.Text = "Work Anywhere Group"
+        Me.BusinessOpportunitiesToolStripMenuItem.Name = "BusinessOpportunitiesToolStripMenuItem"
+        Me.BusinessOpportunitiesToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.BusinessOpportunitiesToolStripMenuItem.Text = "Work Anywhere Group"
         '
         'GreatHostingToolStripMenuItem
         '
@@ -446,7 +446,7 @@ Partial Class Main
     Friend WithEvents lblExample As System.Windows.Forms.Label
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HealthBenefitsOpportunitiesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BusinessOpportunitiesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SendFeedbackToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents splitKeyword As System.Windows.Forms.SplitContainer
     Friend WithEvents txtKeywords As System.Windows.Forms.TextBox

@@ -236,7 +236,7 @@ Public Class Main
         Process.Start("http://www.links.example/trackit/go.php?c=ppcmixer&s=s07")
     End Sub
 
-    Private Sub BusinessOpportunitiesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HealthBenefitsOpportunitiesToolStripMenuItem.Click
+    Private Sub BusinessOpportunitiesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BusinessOpportunitiesToolStripMenuItem.Click
         Process.Start("http://www.links.example/trackit/go.php?c=ppcmixer&s=s01")
     End Sub
 
