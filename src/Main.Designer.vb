@@ -44,10 +44,10 @@ Partial Class Main
         Me.txtListingNames = New System.Windows.Forms.TextBox
         Me.mnuListingNames = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.mnuSelectAllListingNames = New System.Windows.Forms.ToolStripMenuItem
-        Me.panelUrls = New System.Windows.Forms.Panel
+        Me.panelListingNames = New System.Windows.Forms.Panel
         Me.lblTitleListingName = New System.Windows.Forms.Label
         Me.txtURLs = New System.Windows.Forms.TextBox
-        Me.Panel2 = New System.Windows.Forms.Panel
+        Me.panelUrls = New System.Windows.Forms.Panel
         Me.lblTitleUrl = New System.Windows.Forms.Label
         Me.pnlCommands = New System.Windows.Forms.Panel
         Me.btnClearResults = New System.Windows.Forms.Button
@@ -69,8 +69,8 @@ Partial Class Main
         Me.splitResults.Panel2.SuspendLayout()
         Me.splitResults.SuspendLayout()
         Me.mnuListingNames.SuspendLayout()
+        Me.panelListingNames.SuspendLayout()
         Me.panelUrls.SuspendLayout()
-        Me.Panel2.SuspendLayout()
         Me.pnlCommands.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -235,13 +235,13 @@ Partial Class Main
         'splitResults.Panel1
         '
         Me.splitResults.Panel1.Controls.Add(Me.txtListingNames)
-        Me.splitResults.Panel1.Controls.Add(Me.panelUrls)
+        Me.splitResults.Panel1.Controls.Add(Me.panelListingNames)
         Me.splitResults.Panel1MinSize = 100
         '
         'splitResults.Panel2
         '
         Me.splitResults.Panel2.Controls.Add(Me.txtURLs)
-        Me.splitResults.Panel2.Controls.Add(Me.Panel2)
+        Me.splitResults.Panel2.Controls.Add(Me.panelUrls)
         Me.splitResults.Size = New System.Drawing.Size(406, 269)
         Me.splitResults.SplitterDistance = 194
         Me.splitResults.TabIndex = 0
@@ -270,14 +270,14 @@ Partial Class Main
         Me.mnuSelectAllListingNames.Size = New System.Drawing.Size(216, 22)
         Me.mnuSelectAllListingNames.Text = "Select and Copy All"
         '
-        'panelUrls
+        'panelListingNames
         '
-        Me.panelUrls.Controls.Add(Me.lblTitleListingName)
-        Me.panelUrls.Dock = System.Windows.Forms.DockStyle.Top
-        Me.panelUrls.Location = New System.Drawing.Point(0, 0)
-        Me.panelUrls.Name = "panelUrls"
-        Me.panelUrls.Size = New System.Drawing.Size(194, 25)
-        Me.panelUrls.TabIndex = 1
+        Me.panelListingNames.Controls.Add(Me.lblTitleListingName)
+        Me.panelListingNames.Dock = System.Windows.Forms.DockStyle.Top
+        Me.panelListingNames.Location = New System.Drawing.Point(0, 0)
+        Me.panelListingNames.Name = "panelListingNames"
+        Me.panelListingNames.Size = New System.Drawing.Size(194, 25)
+        Me.panelListingNames.TabIndex = 1
         '
         'lblTitleListingName
         '
@@ -299,14 +299,14 @@ Partial Class Main
         Me.txtURLs.Size = New System.Drawing.Size(208, 269)
         Me.txtURLs.TabIndex = 4
         '
-        'Panel2
+        'panelUrls
         '
-        Me.Panel2.Controls.Add(Me.lblTitleUrl)
-        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Top
-        Me.Panel2.Location = New System.Drawing.Point(0, 0)
-        Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(208, 25)
-        Me.Panel2.TabIndex = 1
+        Me.panelUrls.Controls.Add(Me.lblTitleUrl)
+        Me.panelUrls.Dock = System.Windows.Forms.DockStyle.Top
+        Me.panelUrls.Location = New System.Drawing.Point(0, 0)
+        Me.panelUrls.Name = "panelUrls"
+        Me.panelUrls.Size = New System.Drawing.Size(208, 25)
+        Me.panelUrls.TabIndex = 1
         '
         'lblTitleUrl
         '
@@ -427,10 +427,10 @@ Partial Class Main
         Me.splitResults.Panel2.PerformLayout()
         Me.splitResults.ResumeLayout(False)
         Me.mnuListingNames.ResumeLayout(False)
+        Me.panelListingNames.ResumeLayout(False)
+        Me.panelListingNames.PerformLayout()
         Me.panelUrls.ResumeLayout(False)
         Me.panelUrls.PerformLayout()
-        Me.Panel2.ResumeLayout(False)
-        Me.Panel2.PerformLayout()
         Me.pnlCommands.ResumeLayout(False)
         Me.ResumeLayout(False)
 
@@ -454,10 +454,10 @@ Partial Class Main
     Friend WithEvents lblTitleKeywords As System.Windows.Forms.Label
     Friend WithEvents splitResults As System.Windows.Forms.SplitContainer
     Friend WithEvents txtListingNames As System.Windows.Forms.TextBox
-    Friend WithEvents panelUrls As System.Windows.Forms.Panel
+    Friend WithEvents panelListingNames As System.Windows.Forms.Panel
     Friend WithEvents lblTitleListingName As System.Windows.Forms.Label
     Friend WithEvents txtURLs As System.Windows.Forms.TextBox
-    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents panelUrls As System.Windows.Forms.Panel
     Friend WithEvents lblTitleUrl As System.Windows.Forms.Label
     Friend WithEvents btnClearResults As System.Windows.Forms.Button
     Friend WithEvents mnuTextUrls As System.Windows.Forms.ContextMenuStrip

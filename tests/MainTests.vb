@@ -44,7 +44,7 @@ Public Class MainTests
         Dim main As Form = OpenMain()
         Assert.Equal("http://www.mysite.example/{keyword}/{expanded}.html", Find(Of TextBox)(main, "txtUrlFormat").Text)
         Assert.Equal("mysite.example" & vbCrLf & "seewhy", Find(Of TextBox)(main, "txtKeywords").Text)
-        For Each pane As String() In {({"panelKeywords", "txtKeywords"}), ({"panelUrls", "txtListingNames"}), ({"Panel2", "txtURLs"})}
+        For Each pane As String() In {({"panelKeywords", "txtKeywords"}), ({"panelListingNames", "txtListingNames"}), ({"panelUrls", "txtURLs"})}
             Assert.True(Find(Of TextBox)(main, pane(1)).Top >= Find(Of Panel)(main, pane(0)).Bottom, pane(1) & " covers its title")
         Next
     End Sub
