@@ -34,14 +34,14 @@ Public Class DomainOptions
         End If
     End Sub
 
-    Private Sub KeywordOptions_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub DomainOptions_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         My.Settings.KWOptionsLocationX = Me.Location.X
         My.Settings.KWOptionsLocationY = Me.Location.Y
         My.Settings.KWOptionsHeight = Me.Height
         My.Settings.KWOptionsWidth = Me.Width
     End Sub
 
-    Private Sub KeywordOptions_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub DomainOptions_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Setting li.Checked below raises ItemCheck; this flag stops those changes being saved
         ' back as the inverse of the stored value.
         m_IsLoading = True

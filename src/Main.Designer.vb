@@ -54,7 +54,7 @@ Partial Class Main
         Me.btnClear = New System.Windows.Forms.Button
         Me.btnKeywordsGo = New System.Windows.Forms.Button
         Me.btnDomainMix = New System.Windows.Forms.Button
-        Me.btnKeywordOptions = New System.Windows.Forms.Button
+        Me.btnDomainOptions = New System.Windows.Forms.Button
         Me.TheVeldaRio = New System.Windows.Forms.ToolStripMenuItem
         Me.splitMain.Panel1.SuspendLayout()
         Me.splitMain.Panel2.SuspendLayout()
@@ -323,7 +323,7 @@ Partial Class Main
         Me.pnlCommands.Controls.Add(Me.btnClear)
         Me.pnlCommands.Controls.Add(Me.btnKeywordsGo)
         Me.pnlCommands.Controls.Add(Me.btnDomainMix)
-        Me.pnlCommands.Controls.Add(Me.btnKeywordOptions)
+        Me.pnlCommands.Controls.Add(Me.btnDomainOptions)
         Me.pnlCommands.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.pnlCommands.Location = New System.Drawing.Point(0, 269)
         Me.pnlCommands.Name = "pnlCommands"
@@ -378,18 +378,18 @@ Partial Class Main
         Me.btnDomainMix.Text = "Domain Mix"
         Me.btnDomainMix.UseVisualStyleBackColor = False
         '
-        'btnKeywordOptions
+        'btnDomainOptions
         '
-        Me.btnKeywordOptions.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.btnKeywordOptions.FlatAppearance.BorderSize = 0
-        Me.btnKeywordOptions.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.btnKeywordOptions.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnKeywordOptions.Location = New System.Drawing.Point(368, 2)
-        Me.btnKeywordOptions.Name = "btnKeywordOptions"
-        Me.btnKeywordOptions.Size = New System.Drawing.Size(100, 25)
-        Me.btnKeywordOptions.TabIndex = 23
-        Me.btnKeywordOptions.Text = "Domain Options"
-        Me.btnKeywordOptions.UseVisualStyleBackColor = False
+        Me.btnDomainOptions.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.btnDomainOptions.FlatAppearance.BorderSize = 0
+        Me.btnDomainOptions.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnDomainOptions.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnDomainOptions.Location = New System.Drawing.Point(368, 2)
+        Me.btnDomainOptions.Name = "btnDomainOptions"
+        Me.btnDomainOptions.Size = New System.Drawing.Size(100, 25)
+        Me.btnDomainOptions.TabIndex = 23
+        Me.btnDomainOptions.Text = "Domain Options"
+        Me.btnDomainOptions.UseVisualStyleBackColor = False
         '
         'TheVeldaRio
         '
@@ -441,7 +441,7 @@ Partial Class Main
     Friend WithEvents lblUrlFormat As System.Windows.Forms.Label
     Friend WithEvents txtUrlFormat As System.Windows.Forms.TextBox
     Friend WithEvents btnDomainMix As System.Windows.Forms.Button
-    Friend WithEvents btnKeywordOptions As System.Windows.Forms.Button
+    Friend WithEvents btnDomainOptions As System.Windows.Forms.Button
     Friend WithEvents btnClear As System.Windows.Forms.Button
     Friend WithEvents lblExample As System.Windows.Forms.Label
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip

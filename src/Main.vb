@@ -184,7 +184,7 @@ Public Class Main
     End Sub
 
 
-    Private Sub btnKeywordOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKeywordOptions.Click
+    Private Sub btnDomainOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDomainOptions.Click
         DomainOptions.Show()
     End Sub
 

@@ -77,7 +77,7 @@ Public Class MainTests
     <Fact>
     Public Sub UncheckedDomainOptionIsLeftOutOfDomainMixAndStaysUnchecked()
         Dim main As Form = OpenMain()
-        Click(main, "btnKeywordOptions")
+        Click(main, "btnDomainOptions")
         Dim options As Form = Application.OpenForms("DomainOptions")
         Dim formats As ListView = Find(Of ListView)(options, "lvwDomainFormats")
         formats.Items(6).Checked = False
@@ -86,7 +86,7 @@ Public Class MainTests
         Assert.Equal(String.Join(vbCrLf, "ab.com", "www.ab.com", "http://www.ab.com", "www.ab", "www ab com", "wwwabcom", "http www ab com"),
                      Find(Of TextBox)(main, "txtListingNames").Text)
         options.Close()
-        Click(main, "btnKeywordOptions")
+        Click(main, "btnDomainOptions")
         formats = Find(Of ListView)(Application.OpenForms("DomainOptions"), "lvwDomainFormats")
         Assert.False(formats.Items(6).Checked)
         Assert.True(formats.Items(5).Checked)
